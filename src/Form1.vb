@@ -30,8 +30,9 @@ Partial Public Class Form1
     Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents CheckBox10 As System.Windows.Forms.CheckBox
+    Private temp_index1, temp_index2 As Integer
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim d As New ToolTip
         ' Delays are in milliseconds: a tip shows after 1 s, stays 5 s, and moving to another
         ' control reshows after 0.5 s. ShowAlways shows tips even when the form is not active.
@@ -85,6 +86,64 @@ Partial Public Class Form1
         ListBox4.Items.Clear()
         Find_liners()
 
+    End Sub
+
+    ''' <summary>
+    ''' Lists the part number of every catalogue slot that fits the instrument, the injection mode
+    ''' and each ticked application. RadioButton6, or no mode chosen, sets no injection criterion.
+    ''' </summary>
+    Private Sub Find_liners()
+        Dim applications() As CheckBox = {Nothing, CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5, CheckBox6, CheckBox7, CheckBox8, CheckBox9, CheckBox10}
+        ListBox4.Items.Clear()
+        For i As Integer = 0 To 92
+            Dim fits As Boolean = instrument(i, ComboBox1.SelectedIndex)
+            If RadioButton1.Checked Then fits = fits And injection(i, 0)
+            If RadioButton2.Checked Then fits = fits And injection(i, 1)
+            If RadioButton3.Checked Then fits = fits And injection(i, 0) And injection(i, 1)
+            If RadioButton4.Checked Then fits = fits And injection(i, 2)
+            If RadioButton5.Checked Then fits = fits And injection(i, 3)
+            For n As Integer = 1 To 10
+                If applications(n).Checked Then fits = fits And application(i, n)
+            Next
+            If fits Then ListBox4.Items.Add(liner(i))
+        Next
+    End Sub
+
+    Private Sub Selection_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged, _
+        RadioButton1.CheckedChanged, RadioButton2.CheckedChanged, RadioButton3.CheckedChanged, RadioButton4.CheckedChanged, RadioButton5.CheckedChanged, RadioButton6.CheckedChanged, _
+        CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, _
+        CheckBox6.CheckedChanged, CheckBox7.CheckedChanged, CheckBox8.CheckedChanged, CheckBox9.CheckedChanged, CheckBox10.CheckedChanged
+        Find_liners()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the chosen liner's details; liner() is the row's key. Clearing the list selects nothing.
+    ''' </summary>
+    Private Sub ListBox4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox4.SelectedIndexChanged
+        If ListBox4.SelectedIndex < 0 Then Exit Sub
+        liner_index = Array.IndexOf(liner, ListBox4.SelectedItem)
+        Label10.Text = comment(liner_index, 0)
+        Label11.Text = comment(liner_index, 1)
+        Label12.Text = comment(liner_index, 2)
+        Label13.Text = comment(liner_index, 3)
+        Label14.Text = comment(liner_index, 4)
+        Label15.Text = comment(liner_index, 5)
+        Label16.Text = comment(liner_index, 6)
+        Label17.Text = "Liner volume:" & Str(volume(liner_index)) & " µL"
+        PictureBox1.Image = My.Resources.liner_help
+        Button1.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Form4 reads liner_index when it loads, so each click opens a new calculator on the liner shown.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim calculator As New Form4
+        calculator.Show()
+    End Sub
+
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        Form2.Show()
     End Sub
 
 End Class
