@@ -60,7 +60,7 @@ Public Class Form4
         solvent(9) = Chr(9) & "Cyclopentane" & Chr(9)
         Boiling_point(9) = 49.3
         Density(9) = 0.745
-        Mw(9) = 49.3
+        Mw(9) = 70.13
         solvent(10) = Chr(9) & "Decahydronaphthalene" & Chr(9)
         Boiling_point(10) = 191.7
         Density(10) = 0.886
@@ -207,7 +207,7 @@ Public Class Form4
     ''' drops the character. Only top-row digits, keypad digits and Backspace pass, so a decimal
     ''' point or minus sign is blocked.
     ''' </summary>
-    Private Sub textBox1_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub textBox1_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TextBox1.KeyDown
         nonNumberEntered = False
 
         ' Determine whether the keystroke is a number from the top of the keyboard.
@@ -225,7 +225,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub textBox1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub textBox1_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TextBox1.KeyPress
         ' Check for the flag being set in the KeyDown event.
         If nonNumberEntered = True Then
             'Stop the character from being entered into the control
@@ -234,7 +234,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub textBox2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub textBox2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TextBox2.KeyDown
         nonNumberEntered = False
 
         ' Determine whether the keystroke is a number from the top of the keyboard.
@@ -252,7 +252,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub textBox2_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub textBox2_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TextBox2.KeyPress
         ' Check for the flag being set in the KeyDown event.
         If nonNumberEntered = True Then
             'Stop the character from being entered into the control
@@ -261,7 +261,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub textBox3_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub textBox3_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles TextBox3.KeyDown
         nonNumberEntered = False
 
         ' Determine whether the keystroke is a number from the top of the keyboard.
@@ -279,7 +279,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub textBox3_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub textBox3_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles TextBox3.KeyPress
         ' Check for the flag being set in the KeyDown event.
         If nonNumberEntered = True Then
             'Stop the character from being entered into the control
