@@ -3790,7 +3790,7 @@ Partial Public Class Form1
         injection(85, 1) = False
         injection(85, 2) = True
         injection(85, 3) = False
-        application(88, 0) = False
+        application(85, 0) = False
         application(85, 1) = False
         application(85, 2) = False
         application(85, 3) = False
