@@ -20,7 +20,7 @@ Public Class Form4
     Private nonNumberEntered As Boolean
 
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         solvent(0) = Chr(9) & "Acetone" & Chr(9)
         Boiling_point(0) = 56
         Density(0) = 0.79
