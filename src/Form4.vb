@@ -374,7 +374,7 @@ Public Class Form4
             ' The bar is 2.5 px per percent, so 40 % gives 100 px and 100 % gives 250 px. Anything
             ' above 100 % is capped at 250.
             If saturation <= 100 Then
-                PictureBox2.Height = CInt(Int(2.5 * saturation))
+                PictureBox2.Height = Int(2.5 * saturation)
             Else
                 PictureBox2.Height = 250
             End If
@@ -428,7 +428,7 @@ Public Class Form4
         End If
         If ComboBox1.SelectedIndex = 5 Then
             'torr
-            TextBox3.Text = Int(10 * inlet_pressure / 133.322) / (10)
+            TextBox3.Text = Int(10 * inlet_pressure / 133.322) / 10
         End If
     End Sub
 
