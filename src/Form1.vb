@@ -33,10 +33,10 @@ Partial Public Class Form1
     Private temp_index1, temp_index2 As Integer
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim d As New ToolTip
+        Dim tips As New ToolTip
         ' Delays are in milliseconds: a tip shows after 1 s, stays 5 s, and moving to another
         ' control reshows after 0.5 s. ShowAlways shows tips even when the form is not active.
-        With d
+        With tips
             .AutoPopDelay = 5000
             .InitialDelay = 1000
             .ReshowDelay = 500
