@@ -95,14 +95,14 @@ Partial Public Class Form1
     Private Sub Find_liners()
         Dim applications() As CheckBox = {Nothing, CheckBox1, CheckBox2, CheckBox3, CheckBox4, CheckBox5, CheckBox6, CheckBox7, CheckBox8, CheckBox9, CheckBox10}
         ListBox4.Items.Clear()
-        For i As Integer = 0 To 92
+        For i As Integer = 0 To UBound(liner)
             Dim fits As Boolean = instrument(i, ComboBox1.SelectedIndex)
             If RadioButton1.Checked Then fits = fits And injection(i, 0)
             If RadioButton2.Checked Then fits = fits And injection(i, 1)
             If RadioButton3.Checked Then fits = fits And injection(i, 0) And injection(i, 1)
             If RadioButton4.Checked Then fits = fits And injection(i, 2)
             If RadioButton5.Checked Then fits = fits And injection(i, 3)
-            For n As Integer = 1 To 10
+            For n As Integer = 1 To UBound(applications)
                 If applications(n).Checked Then fits = fits And application(i, n)
             Next
             If fits Then ListBox4.Items.Add(liner(i))
